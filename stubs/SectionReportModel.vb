@@ -35,6 +35,10 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Public Property KeepTogether As Boolean
         Public Property NewPage As NewPage
         Public ReadOnly Property Controls As New List(Of ARControl)
+
+        Friend Sub OnBeforePrint()
+            RaiseEvent BeforePrint(Me, EventArgs.Empty)
+        End Sub
     End Class
 
     Public Class PageHeader
@@ -71,6 +75,13 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Public Property Height As Single
         Public Property Visible As Boolean = True
 
+        ''' <summary>
+        ''' The text the control prints, or Nothing where it only draws.
+        ''' </summary>
+        Friend Overridable Function PrintedText() As String
+            Return Nothing
+        End Function
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
@@ -90,6 +101,12 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Public Property SummaryRunning As SummaryRunning
         Public Property SummaryType As SummaryType
         Public Property Value As Object
+
+        Friend Overrides Function PrintedText() As String
+            If Value Is Nothing Then Return If(DataField = "", Text, "")
+            If OutputFormat <> "" AndAlso TypeOf Value Is IFormattable Then Return DirectCast(Value, IFormattable).ToString(OutputFormat, Nothing)
+            Return Value.ToString()
+        End Function
     End Class
 
     Public Class Label
@@ -98,6 +115,10 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Public Property Style As String
         Public Property Text As String
         Public Property Padding As PaddingEx
+
+        Friend Overrides Function PrintedText() As String
+            Return Text
+        End Function
     End Class
 
     Public Class Picture
@@ -106,6 +127,11 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Public Property ImageData As Object
         Public Property PictureAlignment As PictureAlignment
         Public Property Image As System.Drawing.Image
+
+        Friend Overrides Function PrintedText() As String
+            If Image Is Nothing Then Return ""
+            Return String.Format("image {0}x{1}", Image.Width, Image.Height)
+        End Function
     End Class
 
     Public Class Shape
