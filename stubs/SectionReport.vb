@@ -57,18 +57,23 @@ Namespace GrapeCity.ActiveReports
                     If row = 0 OrElse Not Equals(key, keys(g)) Then level = g
                     keys(g) = key
                 Next
-                For g = mHeaders.Count - 1 To If(row = 0, mHeaders.Count, level) Step -1
-                    PrintSection(footers(g), row - 1, g)
-                Next
+                If row > 0 Then CloseGroups(footers, level, row - 1)
                 For g = level To mHeaders.Count - 1
                     PrintSection(mHeaders(g), row, g)
                 Next
                 PrintSection(Sections.OfType(Of Detail)().First(), row, -1)
             Next
-            For g = mHeaders.Count - 1 To If(mRows.Count = 0, mHeaders.Count, 0) Step -1
-                PrintSection(footers(g), mRows.Count - 1, g)
-            Next
+            If mRows.Count > 0 Then CloseGroups(footers, 0, mRows.Count - 1)
             If Document.Pages.Last().Lines.Count = 0 Then Document.Pages.RemoveAt(Document.Pages.Count - 1)
+        End Sub
+
+        ''' <summary>
+        ''' Prints the footers of the groups from the innermost out to level, after their last row.
+        ''' </summary>
+        Private Sub CloseGroups(footers As List(Of GroupFooter), level As Integer, lastRow As Integer)
+            For g = mHeaders.Count - 1 To level Step -1
+                PrintSection(footers(g), lastRow, g)
+            Next
         End Sub
 
         Private Sub PrintSection(section As SectionReportModel.Section, row As Integer, group As Integer)
