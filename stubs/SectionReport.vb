@@ -42,6 +42,7 @@ Namespace GrapeCity.ActiveReports
             mRows = CType(DataSource, DataTable).Rows
             mHeaders = Sections.OfType(Of GroupHeader)().ToList()
             Dim footers = Sections.OfType(Of GroupFooter)().Reverse().ToList()
+            Dim detail = Sections.OfType(Of Detail)().First()
             Dim keys(mHeaders.Count - 1) As Object
             ReDim mFirstRow(mHeaders.Count - 1)
             ReDim mFirstPage(mHeaders.Count - 1)
@@ -61,7 +62,7 @@ Namespace GrapeCity.ActiveReports
                 For g = level To mHeaders.Count - 1
                     PrintSection(mHeaders(g), row, g)
                 Next
-                PrintSection(Sections.OfType(Of Detail)().First(), row, -1)
+                PrintSection(detail, row, -1)
             Next
             If mRows.Count > 0 Then CloseGroups(footers, 0, mRows.Count - 1)
             If Document.Pages.Last().Lines.Count = 0 Then Document.Pages.RemoveAt(Document.Pages.Count - 1)
