@@ -644,6 +644,7 @@ Partial Public Class rptBill
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.OutputFormat = resources.GetString("TextBox15.OutputFormat")
         Me.TextBox15.Style = "font-size: 9.75pt; text-align: right; vertical-align: top"
+        Me.TextBox15.SummaryGroup = "GroupHeader3"
         Me.TextBox15.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox15.Text = "123,456,789"
         Me.TextBox15.Top = 0.4330709!

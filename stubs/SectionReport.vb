@@ -90,7 +90,9 @@ Namespace GrapeCity.ActiveReports
                 If box.SummaryType = SummaryType.PageCount Then
                     box.Value = pages.Count - mFirstPage(mHeaders.FindIndex(Function(h) h.Name = box.SummaryGroup)) + 1
                 ElseIf box.SummaryType = SummaryType.SubTotal Then
-                    Dim first = mFirstRow(group)
+                    ' SummaryGroup names the group that starts the sum again; without one it sums every row so far.
+                    Dim summaryGroup = mHeaders.FindIndex(Function(h) h.Name = box.SummaryGroup)
+                    Dim first = If(summaryGroup < 0, 0, mFirstRow(summaryGroup))
                     box.Value = Enumerable.Range(first, row - first + 1).Sum(Function(r) CDec(If(Field(mRows(r), box.DataField), 0)))
                 ElseIf box.DataField <> "" Then
                     box.Value = Field(mRows(row), box.DataField)
