@@ -87,11 +87,11 @@ Namespace GrapeCity.ActiveReports
             End If
 
             For Each box In section.Controls.OfType(Of TextBox)()
+                Dim summaryGroup = mHeaders.FindIndex(Function(h) h.Name = box.SummaryGroup)
                 If box.SummaryType = SummaryType.PageCount Then
-                    box.Value = pages.Count - mFirstPage(mHeaders.FindIndex(Function(h) h.Name = box.SummaryGroup)) + 1
+                    box.Value = pages.Count - mFirstPage(summaryGroup) + 1
                 ElseIf box.SummaryType = SummaryType.SubTotal Then
                     ' SummaryGroup names the group that starts the sum again; without one it sums every row so far.
-                    Dim summaryGroup = mHeaders.FindIndex(Function(h) h.Name = box.SummaryGroup)
                     Dim first = If(summaryGroup < 0, 0, mFirstRow(summaryGroup))
                     box.Value = Enumerable.Range(first, row - first + 1).Sum(Function(r) CDec(If(Field(mRows(r), box.DataField), 0)))
                 ElseIf box.DataField <> "" Then
